@@ -415,6 +415,15 @@ Public Class MultiProgramm
     End Sub
 
     ''' <summary>
+    ''' Removes the tray icon while the message loop still runs. Mono does not put NotifyIcon1 into
+    ''' the designer's components, so Dispose would leave it to the finalizer, which hangs at exit
+    ''' when the icon sits in a tray.
+    ''' </summary>
+    Private Sub MultiProgramm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        NotifyIcon1.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' ExitThread ends this thread's message loop, so Kategorie windows left open or hidden by a
     ''' start do not keep the program running once the main window is closed.
     ''' </summary>
