@@ -197,11 +197,11 @@ Public Class JobTests
     ''' its process id to one log.
     ''' </summary>
     Private Class Scripts
-        Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(JobTests.Folder, Path.GetRandomFileName())).FullName
-        Private ReadOnly Log As String = Path.Combine(Folder, "log")
+        Private ReadOnly ScriptFolder As String = Directory.CreateDirectory(Path.Combine(Folder, Path.GetRandomFileName())).FullName
+        Private ReadOnly Log As String = Path.Combine(ScriptFolder, "log")
 
         Public Function Make(entry As Integer) As String
-            Dim script = Path.Combine(Folder, entry.ToString())
+            Dim script = Path.Combine(ScriptFolder, entry.ToString())
             File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo " & entry & " $$ >> " & Log & vbLf)
             Process.Start("chmod", "+x " & script).WaitForExit()
             Return script
