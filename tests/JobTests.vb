@@ -91,11 +91,12 @@ Public Class JobTests
         Dim startButtons = {main.Button1, main.Button4, main.Button6, main.Button8, main.Button10, main.Button12}
         Dim startItems = {main.Kategorie1ÖffnenToolStripMenuItem, main.Kategorie2ÖffnenToolStripMenuItem, main.Kategorie3StartenToolStripMenuItem,
                           main.Kategorie4StartenToolStripMenuItem, main.Kategorie5StartenToolStripMenuItem, main.Kategorie6StartenToolStripMenuItem}
+        Dim entries = {scripts.Make(1), "", scripts.Make(3), scripts.Make(4), scripts.Make(5), scripts.Make(6)}
         For group = 1 To 6
             openButtons(group - 1).PerformClick()
-            Dim entries = Boxes(Kategorie(group))
+            Dim entryBoxes = Boxes(Kategorie(group))
             For entry = 1 To 6
-                entries(entry - 1).Text = If(entry = 2, "", scripts.Make(entry))
+                entryBoxes(entry - 1).Text = entries(entry - 1)
             Next
             Kategorie(group).Close()
         Next
