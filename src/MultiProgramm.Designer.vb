@@ -82,9 +82,9 @@ Partial Class MultiProgramm
         Me.FolderBrowserDialog2 = New System.Windows.Forms.FolderBrowserDialog()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.Kategorie1ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Kategorie1StartenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Kategorie1EinstellungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Kategorie2ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Kategorie2StartenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Kategorie2EinstellungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Kategorie3StartenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Kategorie3EinstellungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -518,15 +518,15 @@ Partial Class MultiProgramm
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Kategorie1ÖffnenToolStripMenuItem, Me.Kategorie1EinstellungToolStripMenuItem, Me.Kategorie2ÖffnenToolStripMenuItem, Me.Kategorie2EinstellungToolStripMenuItem, Me.Kategorie3StartenToolStripMenuItem, Me.Kategorie3EinstellungToolStripMenuItem, Me.Kategorie4StartenToolStripMenuItem, Me.Kategorie4EinstellungToolStripMenuItem, Me.Kategorie5StartenToolStripMenuItem, Me.Kategorie5EinstellungToolStripMenuItem, Me.Kategorie6StartenToolStripMenuItem, Me.Kategorie6EinstellungToolStripMenuItem, Me.ProgrammSchließenToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Kategorie1StartenToolStripMenuItem, Me.Kategorie1EinstellungToolStripMenuItem, Me.Kategorie2StartenToolStripMenuItem, Me.Kategorie2EinstellungToolStripMenuItem, Me.Kategorie3StartenToolStripMenuItem, Me.Kategorie3EinstellungToolStripMenuItem, Me.Kategorie4StartenToolStripMenuItem, Me.Kategorie4EinstellungToolStripMenuItem, Me.Kategorie5StartenToolStripMenuItem, Me.Kategorie5EinstellungToolStripMenuItem, Me.Kategorie6StartenToolStripMenuItem, Me.Kategorie6EinstellungToolStripMenuItem, Me.ProgrammSchließenToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(203, 290)
         '
-        'Kategorie1ÖffnenToolStripMenuItem
+        'Kategorie1StartenToolStripMenuItem
         '
-        Me.Kategorie1ÖffnenToolStripMenuItem.Name = "Kategorie1ÖffnenToolStripMenuItem"
-        Me.Kategorie1ÖffnenToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
-        Me.Kategorie1ÖffnenToolStripMenuItem.Text = "Kategorie (1) starten"
+        Me.Kategorie1StartenToolStripMenuItem.Name = "Kategorie1StartenToolStripMenuItem"
+        Me.Kategorie1StartenToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.Kategorie1StartenToolStripMenuItem.Text = "Kategorie (1) starten"
         '
         'Kategorie1EinstellungToolStripMenuItem
         '
@@ -534,11 +534,11 @@ Partial Class MultiProgramm
         Me.Kategorie1EinstellungToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
         Me.Kategorie1EinstellungToolStripMenuItem.Text = "Kategorie (1) Einstellung"
         '
-        'Kategorie2ÖffnenToolStripMenuItem
+        'Kategorie2StartenToolStripMenuItem
         '
-        Me.Kategorie2ÖffnenToolStripMenuItem.Name = "Kategorie2ÖffnenToolStripMenuItem"
-        Me.Kategorie2ÖffnenToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
-        Me.Kategorie2ÖffnenToolStripMenuItem.Text = "Kategorie (2) starten"
+        Me.Kategorie2StartenToolStripMenuItem.Name = "Kategorie2StartenToolStripMenuItem"
+        Me.Kategorie2StartenToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
+        Me.Kategorie2StartenToolStripMenuItem.Text = "Kategorie (2) starten"
         '
         'Kategorie2EinstellungToolStripMenuItem
         '
@@ -719,9 +719,9 @@ Partial Class MultiProgramm
     Friend WithEvents FolderBrowserDialog2 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents Kategorie1ÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Kategorie1StartenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Kategorie1EinstellungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Kategorie2ÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Kategorie2StartenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Kategorie2EinstellungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Kategorie3StartenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Kategorie3EinstellungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

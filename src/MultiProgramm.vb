@@ -391,7 +391,7 @@ Public Class MultiProgramm
     ''' <summary>
     ''' Same steps as Button1_Click, run from the tray menu; the two lists of boxes must stay equal.
     ''' </summary>
-    Private Sub Kategorie1ÖffnenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kategorie1ÖffnenToolStripMenuItem.Click
+    Private Sub Kategorie1StartenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kategorie1StartenToolStripMenuItem.Click
         Kategorie1.Show()
         Kategorie1.Visible = False
         If Not Kategorie1.TextKat1.Text = "" Then
@@ -443,7 +443,7 @@ Public Class MultiProgramm
         Kategorie2.Show()
     End Sub
 
-    Private Sub Kategorie2ÖffnenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kategorie2ÖffnenToolStripMenuItem.Click
+    Private Sub Kategorie2StartenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kategorie2StartenToolStripMenuItem.Click
         Kategorie2.Show()
         Kategorie2.Visible = False
 
@@ -599,10 +599,8 @@ Public Class MultiProgramm
     ''' and replaces designer text such as "Kategorie (1) starten".
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' The items for groups 1 and 2 are named with Öffnen and those for 3 to 6 with Starten,
-        ' but all six are start items.
-        Kategorie1ÖffnenToolStripMenuItem.Text = TextBox2.Text
-        Kategorie2ÖffnenToolStripMenuItem.Text = TextBox4.Text
+        Kategorie1StartenToolStripMenuItem.Text = TextBox2.Text
+        Kategorie2StartenToolStripMenuItem.Text = TextBox4.Text
         Kategorie3StartenToolStripMenuItem.Text = TextBox6.Text
         Kategorie4StartenToolStripMenuItem.Text = TextBox8.Text
         Kategorie5StartenToolStripMenuItem.Text = TextBox10.Text

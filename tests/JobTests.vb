@@ -47,7 +47,7 @@ Public Class JobTests
         main.Show()
         GetType(MultiProgramm).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main.Timer1, EventArgs.Empty})
         names = {main.TextBox2, main.TextBox4, main.TextBox6, main.TextBox8, main.TextBox10, main.TextBox12}
-        Dim trayItems = {main.Kategorie1ÖffnenToolStripMenuItem, main.Kategorie2ÖffnenToolStripMenuItem, main.Kategorie3StartenToolStripMenuItem,
+        Dim trayItems = {main.Kategorie1StartenToolStripMenuItem, main.Kategorie2StartenToolStripMenuItem, main.Kategorie3StartenToolStripMenuItem,
                          main.Kategorie4StartenToolStripMenuItem, main.Kategorie5StartenToolStripMenuItem, main.Kategorie6StartenToolStripMenuItem}
         For group = 1 To 6
             Assert.Equal("Gruppe " & group, names(group - 1).Text)
@@ -89,7 +89,7 @@ Public Class JobTests
         main.Show()
         Dim openButtons = {main.Button2, main.Button3, main.Button5, main.Button7, main.Button9, main.Button11}
         Dim startButtons = {main.Button1, main.Button4, main.Button6, main.Button8, main.Button10, main.Button12}
-        Dim startItems = {main.Kategorie1ÖffnenToolStripMenuItem, main.Kategorie2ÖffnenToolStripMenuItem, main.Kategorie3StartenToolStripMenuItem,
+        Dim startItems = {main.Kategorie1StartenToolStripMenuItem, main.Kategorie2StartenToolStripMenuItem, main.Kategorie3StartenToolStripMenuItem,
                           main.Kategorie4StartenToolStripMenuItem, main.Kategorie5StartenToolStripMenuItem, main.Kategorie6StartenToolStripMenuItem}
         Dim entries = {scripts.Make(1), "", scripts.Make(3), scripts.Make(4), scripts.Make(5), scripts.Make(6)}
         For group = 1 To 6
