@@ -28,9 +28,9 @@ Partial Class MultiProgramm
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeBoxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HerstellerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HerstellerToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -111,7 +111,7 @@ Partial Class MultiProgramm
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.HilfeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(672, 24)
@@ -131,24 +131,24 @@ Partial Class MultiProgramm
         Me.SchließenToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
         Me.SchließenToolStripMenuItem.Text = "Schließen"
         '
-        'InfoToolStripMenuItem
+        'HilfeToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HerstellerToolStripMenuItem, Me.HerstellerToolStripMenuItem1})
-        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.InfoToolStripMenuItem.Text = "Hilfe"
+        Me.HilfeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HilfeBoxToolStripMenuItem, Me.HerstellerToolStripMenuItem})
+        Me.HilfeToolStripMenuItem.Name = "HilfeToolStripMenuItem"
+        Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HilfeToolStripMenuItem.Text = "Hilfe"
+        '
+        'HilfeBoxToolStripMenuItem
+        '
+        Me.HilfeBoxToolStripMenuItem.Name = "HilfeBoxToolStripMenuItem"
+        Me.HilfeBoxToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.HilfeBoxToolStripMenuItem.Text = "Hilfe-Box"
         '
         'HerstellerToolStripMenuItem
         '
         Me.HerstellerToolStripMenuItem.Name = "HerstellerToolStripMenuItem"
         Me.HerstellerToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
-        Me.HerstellerToolStripMenuItem.Text = "Hilfe-Box"
-        '
-        'HerstellerToolStripMenuItem1
-        '
-        Me.HerstellerToolStripMenuItem1.Name = "HerstellerToolStripMenuItem1"
-        Me.HerstellerToolStripMenuItem1.Size = New System.Drawing.Size(124, 22)
-        Me.HerstellerToolStripMenuItem1.Text = "Hersteller"
+        Me.HerstellerToolStripMenuItem.Text = "Hersteller"
         '
         'TextBox1
         '
@@ -664,13 +664,13 @@ Partial Class MultiProgramm
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HerstellerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeBoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
@@ -678,7 +678,7 @@ Partial Class MultiProgramm
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents HerstellerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HerstellerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
     Friend WithEvents Button5 As System.Windows.Forms.Button

@@ -146,16 +146,12 @@ Public Class MultiProgramm
         End If
     End Sub
 
-    Private Sub HerstellerToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HerstellerToolStripMenuItem1.Click
+    Private Sub HerstellerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HerstellerToolStripMenuItem.Click
         MsgBox("Das Programm wurde von Max Beispiel geschrieben" + vbCrLf _
     + "Weitere Informationen zum Hersteller: http : //www.hersteller.example", 0, "Hersteller")
     End Sub
 
-    ''' <summary>
-    ''' This item is captioned "Hilfe-Box" in the designer and opens Help; the item ending in 1 is
-    ''' the one captioned "Hersteller".
-    ''' </summary>
-    Private Sub HerstellerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HerstellerToolStripMenuItem.Click
+    Private Sub HilfeBoxToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HilfeBoxToolStripMenuItem.Click
         Help.Show()
     End Sub
 

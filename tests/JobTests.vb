@@ -130,7 +130,7 @@ Public Class JobTests
     <Fact>
     Public Sub Help_TheHilfeBoxItemShowsTheHelpWindow()
         Dim main = New MultiProgramm()
-        main.HerstellerToolStripMenuItem.PerformClick()
+        main.HilfeBoxToolStripMenuItem.PerformClick()
         Assert.True(My.Forms.Help.Visible)
         Assert.Equal("Hilfe", My.Forms.Help.Text)
         Assert.Contains("Kategorie starten", My.Forms.Help.TextBox1.Text)
