@@ -10,7 +10,7 @@ Public Class MultiProgramm
     ''' Setting a name box raises its TextChanged handler, which writes the same value back and
     ''' saves. The ProgrammB values go into the hidden boxes 1, 3, 5, 7, 9 and 11.
     ''' </summary>
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MultiProgramm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBox1.Text = My.Settings.ProgrammB1
         TextBox2.Text = My.Settings.ProgrammName1
         TextBox3.Text = My.Settings.ProgrammB2
