@@ -148,7 +148,7 @@ Public Class MultiProgramm
 
     Private Sub HerstellerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HerstellerToolStripMenuItem.Click
         MsgBox("Das Programm wurde von Max Beispiel geschrieben" + vbCrLf _
-    + "Weitere Informationen zum Hersteller: http : //www.hersteller.example", 0, "Hersteller")
+    + "Weitere Informationen zum Hersteller: http : //www.hersteller.example", MsgBoxStyle.OkOnly, "Hersteller")
     End Sub
 
     Private Sub HilfeBoxToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HilfeBoxToolStripMenuItem.Click
