@@ -22,9 +22,9 @@ Partial Class Kategorie1
     'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.TextKat1 = New System.Windows.Forms.TextBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
-        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
         Me.TextBox9 = New System.Windows.Forms.TextBox()
         Me.TextBox11 = New System.Windows.Forms.TextBox()
@@ -36,12 +36,12 @@ Partial Class Kategorie1
         Me.Label6 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'TextKat1
+        'TextBox1
         '
-        Me.TextKat1.Location = New System.Drawing.Point(40, 12)
-        Me.TextKat1.Name = "TextKat1"
-        Me.TextKat1.Size = New System.Drawing.Size(382, 20)
-        Me.TextKat1.TabIndex = 0
+        Me.TextBox1.Location = New System.Drawing.Point(40, 12)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(382, 20)
+        Me.TextBox1.TabIndex = 0
         '
         'TextBox3
         '
@@ -50,12 +50,12 @@ Partial Class Kategorie1
         Me.TextBox3.Size = New System.Drawing.Size(382, 20)
         Me.TextBox3.TabIndex = 1
         '
-        'TextBox4
+        'TextBox5
         '
-        Me.TextBox4.Location = New System.Drawing.Point(40, 64)
-        Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(382, 20)
-        Me.TextBox4.TabIndex = 2
+        Me.TextBox5.Location = New System.Drawing.Point(40, 64)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(382, 20)
+        Me.TextBox5.TabIndex = 2
         '
         'TextBox7
         '
@@ -146,18 +146,18 @@ Partial Class Kategorie1
         Me.Controls.Add(Me.TextBox11)
         Me.Controls.Add(Me.TextBox9)
         Me.Controls.Add(Me.TextBox7)
-        Me.Controls.Add(Me.TextBox4)
+        Me.Controls.Add(Me.TextBox5)
         Me.Controls.Add(Me.TextBox3)
-        Me.Controls.Add(Me.TextKat1)
+        Me.Controls.Add(Me.TextBox1)
         Me.Name = "Kategorie1"
         Me.Text = "Kategorie 1"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents TextKat1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox11 As System.Windows.Forms.TextBox

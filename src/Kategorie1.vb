@@ -6,16 +6,16 @@
 Public Class Kategorie1
 
     Private Sub Kategorie1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        TextKat1.Text = My.Settings.Kategorie1Programm1
+        TextBox1.Text = My.Settings.Kategorie1Programm1
         TextBox3.Text = My.Settings.Kategorie1Programm2
-        TextBox4.Text = My.Settings.Kategorie1Programm3
+        TextBox5.Text = My.Settings.Kategorie1Programm3
         TextBox7.Text = My.Settings.Kategorie1Programm4
         TextBox9.Text = My.Settings.Kategorie1Programm5
         TextBox11.Text = My.Settings.Kategorie1Programm6
     End Sub
 
-    Private Sub TextKat1_TextChanged(sender As Object, e As EventArgs) Handles TextKat1.TextChanged
-        My.Settings.Kategorie1Programm1 = TextKat1.Text
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        My.Settings.Kategorie1Programm1 = TextBox1.Text
         My.Settings.Save()
     End Sub
 
@@ -24,8 +24,8 @@ Public Class Kategorie1
         My.Settings.Save()
     End Sub
 
-    Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs) Handles TextBox4.TextChanged
-        My.Settings.Kategorie1Programm3 = TextBox4.Text
+    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged
+        My.Settings.Kategorie1Programm3 = TextBox5.Text
         My.Settings.Save()
     End Sub
 

@@ -37,21 +37,18 @@ Public Class MultiProgramm
         ' loaded but hidden afterwards.
         Kategorie1.Show()
         Kategorie1.Visible = False
-        ' Group 1's form names its first and third launch boxes TextKat1 and TextBox4, where
-        ' groups 2 to 6 use TextBox1 and TextBox5. This same list is repeated in the tray handler
-        ' for group 1, and both must change together.
-        If Not Kategorie1.TextKat1.Text = "" Then
+        If Not Kategorie1.TextBox1.Text = "" Then
             ' Process.Start goes through the shell here, so a file opens in its associated program
             ' and a web link opens in the default browser. An entry that cannot be started raises
             ' an exception out of this handler, and the entries below it in this group are then
             ' not started.
-            Process.Start(Kategorie1.TextKat1.Text)
+            Process.Start(Kategorie1.TextBox1.Text)
         End If
         If Not Kategorie1.TextBox3.Text = "" Then
             Process.Start(Kategorie1.TextBox3.Text)
         End If
-        If Not Kategorie1.TextBox4.Text = "" Then
-            Process.Start(Kategorie1.TextBox4.Text)
+        If Not Kategorie1.TextBox5.Text = "" Then
+            Process.Start(Kategorie1.TextBox5.Text)
         End If
         If Not Kategorie1.TextBox7.Text = "" Then
             Process.Start(Kategorie1.TextBox7.Text)
@@ -390,14 +387,14 @@ Public Class MultiProgramm
     Private Sub Kategorie1StartenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kategorie1StartenToolStripMenuItem.Click
         Kategorie1.Show()
         Kategorie1.Visible = False
-        If Not Kategorie1.TextKat1.Text = "" Then
-            Process.Start(Kategorie1.TextKat1.Text)
+        If Not Kategorie1.TextBox1.Text = "" Then
+            Process.Start(Kategorie1.TextBox1.Text)
         End If
         If Not Kategorie1.TextBox3.Text = "" Then
             Process.Start(Kategorie1.TextBox3.Text)
         End If
-        If Not Kategorie1.TextBox4.Text = "" Then
-            Process.Start(Kategorie1.TextBox4.Text)
+        If Not Kategorie1.TextBox5.Text = "" Then
+            Process.Start(Kategorie1.TextBox5.Text)
         End If
         If Not Kategorie1.TextBox7.Text = "" Then
             Process.Start(Kategorie1.TextBox7.Text)

@@ -188,8 +188,7 @@ Public Class JobTests
 
     ''' <summary>The six entry boxes of a Kategorie form, in start order.</summary>
     Private Shared Function Boxes(form As Form) As Control()
-        Dim names = If(form.Name = "Kategorie1", {"TextKat1", "TextBox3", "TextBox4", "TextBox7", "TextBox9", "TextBox11"},
-                                                 {"TextBox1", "TextBox3", "TextBox5", "TextBox7", "TextBox9", "TextBox11"})
+        Dim names = {"TextBox1", "TextBox3", "TextBox5", "TextBox7", "TextBox9", "TextBox11"}
         Return names.Select(Function(name) form.Controls(name)).ToArray()
     End Function
 
